@@ -245,6 +245,9 @@ Public Class MFColonne
         End Try
     End Sub
 
+    Private Sub GenRelazioneBT_Click(sender As Object, e As EventArgs)
+    End Sub
+
     Private Sub DetailsConfBT_Click(sender As Object, e As EventArgs) Handles DetailsConfBT.Click
         DettagliConfinamentoColonna.Show()
     End Sub

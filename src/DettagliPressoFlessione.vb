@@ -1,0 +1,3 @@
+Public Class DettagliPressoFlessione
+    Inherits DevComponents.DotNetBar.Office2007Form
+End Class

@@ -1,0 +1,3 @@
+Public Class DettagliTaglio
+    Inherits DevComponents.DotNetBar.Office2007Form
+End Class

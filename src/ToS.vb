@@ -1,0 +1,3 @@
+Public Class ToS
+    Inherits DevComponents.DotNetBar.Office2007Form
+End Class

@@ -1,0 +1,3 @@
+' Stand-in for a Word document of the interop namespace Microsoft.Office.Interop.Word.
+Public Class Document
+End Class
