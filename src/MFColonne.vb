@@ -252,7 +252,8 @@ Public Class MFColonne
         DettagliConfinamentoColonna.Show()
     End Sub
 
-    Private Sub MFColonne_Load(sender As Object, e As EventArgs) Handles Me.Load
+    ' Showing the window again after Exit, which clears oColonne, runs this again.
+    Private Sub MFColonne_Load(sender As Object, e As EventArgs) Handles Me.Load, Me.VisibleChanged
         oColonne = True
     End Sub
 

@@ -373,8 +373,9 @@ Partial Public Class MainForm
         DettagliRibaltamento.Show()
     End Sub
 
-    Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Exceptions here are swallowed. oPareti is set only if the lines above succeed.
+    Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load, MyBase.VisibleChanged
+        ' Exceptions here are swallowed. oPareti is set only if the lines above succeed. Showing the
+        ' window again after Exit, which clears oPareti, runs this again.
         Try
             ' Asc of the decimal separator gives 46 for '.' and 44 for ','. SepC holds the other
             ' character. Any other separator leaves culture and SepC unchanged.

@@ -41,28 +41,28 @@ Partial Public Class MainForm
 
                     'SETTAGGIO DEI DATI SELEZIONATI 
                     TipologiaMuratura.LvlConCB.SelectedItem = arrayOfLines(0)       'livello di conoscenza
-                    TipologiaMuratura.fdTB.Text = arrayOfLines(9)                   'fd
-                    TipologiaMuratura.tauTB.Text = arrayOfLines(10)                 'tau
-                    TipologiaMuratura.EM_TB.Text = arrayOfLines(11)                 'EM
-                    TipologiaMuratura.G_TB.Text = arrayOfLines(12)                  'GM
-                    TipologiaMuratura.w_TB.Text = arrayOfLines(13)                  'w
-                    TipologiaMuratura.SpessPannTB.Text = arrayOfLines(14)           's
-                    TipologiaMuratura.AltezzPannTB.Text = arrayOfLines(15)         'h_pannello
-                    TipologiaMuratura.LungPannTB.Text = arrayOfLines(16)           'b_pannello
-                    TipologiaMuratura.NedTB.Text = arrayOfLines(17)                 'N
-                    TipologiaMuratura.VedTB.Text = arrayOfLines(18)                 'V
-                    TipologiaMuratura.MedTB.Text = arrayOfLines(19)                 'M_pfo
-                    TipologiaMuratura.NsdtopTB.Text = arrayOfLines(20)          'Nsd_top
-                    TipologiaMuratura.NsdbaseTB.Text = arrayOfLines(21)         'Nsd_base
-                    TipologiaMuratura.MsdtopTB.Text = arrayOfLines(22)          'Msd_top
-                    TipologiaMuratura.MsdbaseTB.Text = arrayOfLines(23)          'Msd_base
-                    TipologiaMuratura.VsdTB.Text = arrayOfLines(24)                 'V
+                    TipologiaMuratura.fdTB.Text = arrayOfLines(1)                   'fd
+                    TipologiaMuratura.tauTB.Text = arrayOfLines(2)                 'tau
+                    TipologiaMuratura.EM_TB.Text = arrayOfLines(3)                 'EM
+                    TipologiaMuratura.G_TB.Text = arrayOfLines(4)                  'GM
+                    TipologiaMuratura.w_TB.Text = arrayOfLines(5)                  'w
+                    TipologiaMuratura.SpessPannTB.Text = arrayOfLines(6)           's
+                    TipologiaMuratura.AltezzPannTB.Text = arrayOfLines(7)         'h_pannello
+                    TipologiaMuratura.LungPannTB.Text = arrayOfLines(8)           'b_pannello
+                    TipologiaMuratura.NedTB.Text = arrayOfLines(9)                 'N
+                    TipologiaMuratura.VedTB.Text = arrayOfLines(10)                 'V
+                    TipologiaMuratura.MedTB.Text = arrayOfLines(11)                 'M_pfo
+                    TipologiaMuratura.NsdtopTB.Text = arrayOfLines(12)          'Nsd_top
+                    TipologiaMuratura.NsdbaseTB.Text = arrayOfLines(13)         'Nsd_base
+                    TipologiaMuratura.MsdtopTB.Text = arrayOfLines(14)          'Msd_top
+                    TipologiaMuratura.MsdbaseTB.Text = arrayOfLines(15)          'Msd_base
+                    TipologiaMuratura.VsdTB.Text = arrayOfLines(16)                 'V
 
-                    TipologiaRinforzo.MatRCB.SelectedItem = arrayOfLines(25)        'materiale
-                    TipologiaRinforzo.ProdCB.SelectedItem = arrayOfLines(26)        'prodotto
-                    TipologiaRinforzo.nsTB.Text = arrayOfLines(27)                  'numero di strati
-                    TipologiaRinforzo.TB_nsRete.Text = arrayOfLines(28)             'numero di reti per strato
-                    TipologiaRinforzo.dfTB.Text = arrayOfLines(29)                  'alternativa a ds
+                    TipologiaRinforzo.MatRCB.SelectedItem = arrayOfLines(17)        'materiale
+                    TipologiaRinforzo.ProdCB.SelectedItem = arrayOfLines(18)        'prodotto
+                    TipologiaRinforzo.nsTB.Text = arrayOfLines(19)                  'numero di strati
+                    TipologiaRinforzo.TB_nsRete.Text = arrayOfLines(20)             'numero di reti per strato
+                    TipologiaRinforzo.dfTB.Text = arrayOfLines(21)                  'alternativa a ds
 
                     TipologiaMuratura.SaveTipMurBT.PerformClick()
                     TipologiaRinforzo.SaveEditRinfBT.PerformClick()
@@ -125,7 +125,7 @@ Partial Public Class MainForm
                 lvlcon = "KL3"
                 vtype = "Glass"
             ElseIf lang = "es-ES" Then
-                lvlcon = "NC"
+                lvlcon = "NC3"
                 vtype = "Vidrio"
             End If
 

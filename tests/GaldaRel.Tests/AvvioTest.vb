@@ -12,4 +12,19 @@ Public Class AvvioTest
             MyProject.Forms.SplashForm.Close()
         End Try
     End Sub
+
+    <Test>
+    Public Sub PulsantiApronoPareteEColonne()
+        Dim splash = MyProject.Forms.SplashForm
+        Clicca(Sub() splash.Show())
+        splash.ParBT.PerformClick()
+        Assert.That(MyProject.Forms.MainForm.Visible And Not splash.Visible, [Is].True)
+
+        MyProject.Forms.MainForm.EsciToolStripMenuItem.PerformClick()
+        splash.ColBT.PerformClick()
+        Assert.That(MyProject.Forms.MFColonne.Visible And Not splash.Visible, [Is].True)
+
+        MyProject.Forms.MFColonne.EsciToolStripMenuItem.PerformClick()
+        splash.Close()
+    End Sub
 End Class

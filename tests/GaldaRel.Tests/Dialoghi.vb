@@ -1,8 +1,9 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Answers the modal windows that a click opens, as a user would: a timer started before the click
-''' hands each message box or dialog that shows up to the answer, which reads it and closes it.
+''' Drives the program as a user would: answers the modal windows that a click opens (a timer
+''' started before the click hands each message box or dialog that shows up to the answer), and
+''' clicks controls that have no PerformClick.
 ''' </summary>
 Friend Module Dialoghi
     ''' <summary>Caption and text of a message box.</summary>
@@ -12,10 +13,10 @@ Friend Module Dialoghi
     End Function
 
     ''' <summary>
-    ''' Runs the click; each modal window that opens meanwhile goes to risposta (by default its
-    ''' text is noted and it is closed with OK). Gives the texts noted, in order.
+    ''' Runs the click; each modal window that opens meanwhile is noted and goes to risposta (by
+    ''' default it is closed with OK). Gives the texts noted, in order.
     ''' </summary>
-    Function Clicca(azione As Action, Optional risposta As Func(Of Form, DialogResult) = Nothing) As List(Of String)
+    Function Clicca(azione As Action, Optional risposta As Action(Of Form) = Nothing) As List(Of String)
         Dim testi As New List(Of String)
         Dim visti As New HashSet(Of Form)
         Dim timer As New Timer With {.Interval = 100}
@@ -24,7 +25,7 @@ Friend Module Dialoghi
                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                     If f.Modal AndAlso f.Visible AndAlso visti.Add(f) Then
                         testi.Add(Messaggio(f))
-                        f.DialogResult = If(risposta Is Nothing, DialogResult.OK, risposta(f))
+                        If risposta Is Nothing Then f.DialogResult = DialogResult.OK Else risposta(f)
                     End If
                 Next
             End Sub
@@ -37,4 +38,27 @@ Friend Module Dialoghi
         End Try
         Return testi
     End Function
+
+    ''' <summary>Answers a question box with No.</summary>
+    Sub RispondiNo(f As Form)
+        f.DialogResult = DialogResult.No
+    End Sub
+
+    ''' <summary>Answers Mono's file dialog: types the file name and presses Save or Open.</summary>
+    Function ScegliFile(percorso As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim nome = Controlli(f).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                   nome.Text = percorso
+                   Controlli(f).OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+               End Sub
+    End Function
+
+    Function Controlli(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Controlli(x)))
+    End Function
+
+    ''' <summary>A user's click on a label or picture.</summary>
+    Sub Clic(c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
 End Module
