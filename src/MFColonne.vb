@@ -55,8 +55,8 @@ Public Class MFColonne
 
             ElseIf lang = "es-ES" Then
                 Modifica = "Editar"
-                ConfermaSoddisfatta = "VERIFICATION CONFORME"
-                ConfermaNonSoddisfatta = "VERIFICATION NO CONFORME"
+                ConfermaSoddisfatta = "VERIFICACIÓN CONFORME"
+                ConfermaNonSoddisfatta = "VERIFICACIÓN NO CONFORME"
             End If
             If TipModBTX.Text = Modifica Then
                 Dim b, hcol, Amcol, DCol, rcCol, fmd, w, NSD, Nrmd As Double

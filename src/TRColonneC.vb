@@ -194,7 +194,7 @@ Public Class TRColonneC
         ElseIf lang = "en-EN" Then
             sel = "Select..."
         ElseIf lang = "es-ES" Then
-            sel = "Selecciona"
+            sel = "Selecciona..."
         End If
         MFColonne.SelRinfBT.Text = sel
     End Sub

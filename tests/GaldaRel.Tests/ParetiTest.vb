@@ -16,6 +16,12 @@ Public Class ParetiTest
         Finestra.NuovToolStripMenuItem.PerformClick()
     End Sub
 
+    <TearDown>
+    Public Sub Esci()
+        Clicca(Sub() Finestra.EsciToolStripMenuItem.PerformClick())
+        MyProject.Forms.SplashForm.Close()
+    End Sub
+
     Private Sub Esempio()
         Finestra.PannelloN1ToolStripMenuItem.PerformClick()
     End Sub
@@ -212,7 +218,6 @@ Public Class ParetiTest
         Esempio()
         Assert.That(Finestra.Visible, [Is].True)
         Assert.That(Finestra.SelRinfBT.Text, [Is].EqualTo("Editar"))
-        MyProject.Forms.SplashForm.Close()
     End Sub
 
     <Test>
