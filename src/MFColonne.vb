@@ -246,6 +246,43 @@ Public Class MFColonne
     End Sub
 
     Private Sub GenRelazioneBT_Click(sender As Object, e As EventArgs)
+        Dim titolo As String
+
+        If lang = "it-IT" Then
+            titolo = "GaldaRel - Relazione di calcolo: colonna in muratura confinata"
+        ElseIf lang = "en-EN" Then
+            titolo = "GaldaRel - Calculation report: confined masonry column"
+        ElseIf lang = "es-ES" Then
+            titolo = "GaldaRel - Informe de cálculo: columna de mampostería confinada"
+        End If
+
+        Dim dati = Relazione.Dati(ResCompTB.Text, ResTagTB.Text, ModElTB.Text, ModTraTB.Text, PeSpecTB.Text,
+                                  ProdTB.Text, MaltaTB.Text, AnTB.Text, DMagliaTB.Text)
+
+        ' The figures of the confinement details window, for the section type chosen.
+        Relazione.Genera(titolo, dati,
+            Sub()
+                If ConfLBL.Visible Then
+                    Relazione.Intestazione("Verifica di confinamento", "Confinement check", "Verificación de confinamiento")
+                    Relazione.Valore("Nsd", NsdCol_Global, "kN")
+                    If oRettSez = True Then
+                        Relazione.Valore("Nrmcd", NrmcdCol_Global, "kN")
+                        Relazione.Valore("Nrmd", NrmdCol_Global, "kN")
+                        Relazione.Valore("kh", kh_Global, "", "N3")
+                    Else
+                        Relazione.Valore("Nrmcd", NrmcdCCol_Global, "kN")
+                        Relazione.Valore("Nrmd", NRmdCCol_Global, "kN")
+                    End If
+                    Relazione.Valore("ρmat", romat_Global, "", "N4")
+                    Relazione.Valore("kmat", kmat_Global, "", "N4")
+                    Relazione.Valore("εu,rid", epsudrid_Global, "", "N5")
+                    Relazione.Valore("fl", fl_Global, "N/mm²", "N3")
+                    Relazione.Valore("fl,eff", fleff_Global, "N/mm²", "N3")
+                    Relazione.Valore("k'", k_Global, "", "N2")
+                    Relazione.Valore("fmcd", fmcd_Global, "N/mm²", "N3")
+                    Relazione.Scrivi(ConfLBL.Text)
+                End If
+            End Sub)
     End Sub
 
     Private Sub DetailsConfBT_Click(sender As Object, e As EventArgs) Handles DetailsConfBT.Click

@@ -345,4 +345,57 @@ Partial Public Class MainForm
         End If
 
     End Sub
+
+    Private Sub GenRelazioneBT_Click(sender As Object, e As EventArgs) Handles GenRelazioneBT.Click
+        Dim titolo As String
+
+        If lang = "it-IT" Then
+            titolo = "GaldaRel - Relazione di calcolo: parete in muratura rinforzata"
+        ElseIf lang = "en-EN" Then
+            titolo = "GaldaRel - Calculation report: strengthened masonry wall"
+        ElseIf lang = "es-ES" Then
+            titolo = "GaldaRel - Informe de cálculo: pared de mampostería reforzada"
+        End If
+
+        Dim dati = Relazione.Dati(ResCompTB.Text, ResTagTB.Text, ModElTB.Text, ModTraTB.Text, PeSpecTB.Text,
+                                  ProdTB.Text, MaltaTB.Text, AnTB.Text, DMagliaTB.Text)
+        dati.AddRange({"Ef = " & EfTB.Text & " N/mm²", "fT = " & fTTB.Text & " N/mm²", "εu = " & epsuTB.Text})
+
+        ' Only the checks whose result label shows go into the report, with the figures of their
+        ' details windows.
+        Relazione.Genera(titolo, dati,
+            Sub()
+                If TaglioLBL.Visible Then
+                    Relazione.Intestazione("Verifica a taglio", "Shear check", "Verificación a cortante")
+                    Relazione.Valore("Ved", Ved_Global, "kN")
+                    Relazione.Valore("Vt", Vtr_Global, "kN")
+                    Relazione.Valore("Vt,m", Vt_Global, "kN")
+                    Relazione.Valore("Vt,f", Vtf_Global, "kN")
+                    Relazione.Valore("Vt,c", Vtc_Global, "kN")
+                    Relazione.Scrivi(TaglioLBL.Text)
+                End If
+                If PFLBL.Visible Then
+                    Relazione.Intestazione("Verifica a pressoflessione", "Combined bending check", "Verificación a presoflexión")
+                    Relazione.Valore("Med", Med_Global, "kNm")
+                    Relazione.Valore("Mrd", Mrd_Global, "kNm")
+                    Relazione.Valore("yn0", yn0_Global, "mm")
+                    Relazione.Valore("Mrd0", Mrd0_Global, "kNm")
+                    Relazione.Valore("yn", yn_Global, "mm")
+                    Relazione.Scrivi(PFLBL.Text)
+                End If
+                If RibSemLBL.Visible Then
+                    Relazione.Intestazione("Verifica a ribaltamento", "Overturning check", "Verificación a vuelco")
+                    Relazione.Valore("Msd,top", Msdtop_Global, "kNm")
+                    Relazione.Valore("Msd,base", Msdbase_Global, "kNm")
+                    Relazione.Valore("M0d,top", M0dtop_Global, "kNm")
+                    Relazione.Valore("M0d,base", M0dbase_Global, "kNm")
+                    Relazione.Valore("Mrd,top", Mrdtop_Global, "kNm")
+                    Relazione.Valore("Mrd,base", Mrdbase_Global, "kNm")
+                    Relazione.Valore("Vsd", VsdRib_Global, "kN")
+                    Relazione.Valore("Vrd,top", Vrdmtop_Global, "kN")
+                    Relazione.Valore("Vrd,base", Vrdmbase_Global, "kN")
+                    Relazione.Scrivi(RibSemLBL.Text)
+                End If
+            End Sub)
+    End Sub
 End Class
