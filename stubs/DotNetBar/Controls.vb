@@ -151,7 +151,9 @@ Namespace DevComponents.DotNetBar.Controls
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
             ControlPaint.DrawBorder(e.Graphics, ClientRectangle, SystemColors.ControlDark, ButtonBorderStyle.Solid)
-            TextRenderer.DrawText(e.Graphics, Text, New Font(Font, FontStyle.Bold), New Point(4, 3), ForeColor)
+            Using titolo As New Font(Font, FontStyle.Bold)
+                TextRenderer.DrawText(e.Graphics, Text, titolo, New Point(4, 3), ForeColor)
+            End Using
         End Sub
     End Class
 End Namespace
