@@ -29,7 +29,7 @@ Public Class Application
 
     ''' <summary>Closes Word: its windows and the documents it holds.</summary>
     Public Sub Quit()
-        For Each f In finestre.Values
+        For Each f In finestre.Values.ToList()
             f.Close()
         Next
         finestre.Clear()
@@ -41,6 +41,11 @@ Public Class Application
         Dim f As New Form With {.Text = "Word – " & documento.Name, .Width = 640, .Height = 600}
         f.Controls.Add(New TextBox With {.Multiline = True, .ReadOnly = True, .Dock = DockStyle.Fill,
                                          .ScrollBars = ScrollBars.Vertical})
+        ' Closing the window closes its document, as in Word: the next document gets a window of its own.
+        AddHandler f.FormClosed, Sub()
+                                     finestre.Remove(documento)
+                                     Documents.Remove(documento)
+                                 End Sub
         Return f
     End Function
 End Class

@@ -23,6 +23,10 @@ Public Class Documents
         elenco.Clear()
     End Sub
 
+    Friend Sub Remove(documento As Document)
+        elenco.Remove(documento)
+    End Sub
+
     Public Function GetEnumerator() As IEnumerator(Of Document) Implements IEnumerable(Of Document).GetEnumerator
         Return elenco.GetEnumerator()
     End Function

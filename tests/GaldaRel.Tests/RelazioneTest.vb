@@ -42,6 +42,10 @@ Public Class RelazioneTest
         Next
         Assert.That(testo.Split(vbCr).Count(Function(r) r = "VERIFICACIÓN CONFORME"), [Is].EqualTo(2))
         Assert.That(FinestraDiWord().Controls(0).Text, Does.Contain("Vt = 84,7 kN"))
+
+        FinestraDiWord().Close()
+        Assert.That(Clicca(Sub() pareti.GenRelazioneBT.PerformClick()), [Is].Empty)
+        Assert.That(FinestraDiWord().Controls(0).Text, Does.Contain("Vt = 84,7 kN"))
     End Sub
 
     <Test>
