@@ -58,7 +58,7 @@ Public Class MFColonne
                 ConfermaSoddisfatta = "VERIFICACIÓN CONFORME"
                 ConfermaNonSoddisfatta = "VERIFICACIÓN NO CONFORME"
             End If
-            If TipModBTX.Text = Modifica Then
+            If TipModBTX.Text = Modifica And SelRinfBT.Text = Modifica Then
                 Dim b, hcol, Amcol, DCol, rcCol, fmd, w, NSD, Nrmd As Double
                 Dim NrmCd, kcol As Double
                 Dim n As Integer
@@ -404,7 +404,13 @@ Public Class MFColonne
                 End If
             End If
         Catch ex As Exception
-
+            If lang = "it-IT" Then
+                MessageBoxEx.Show("Impossibile salvare il file.", "ATTENZIONE")
+            ElseIf lang = "en-EN" Then
+                MessageBoxEx.Show("Unable to save the file.", "ATTENTION")
+            ElseIf lang = "es-ES" Then
+                MessageBoxEx.Show("No se puede guardar el archivo.", "ATENCIÓN")
+            End If
         End Try
 
 
@@ -508,7 +514,7 @@ Public Class MFColonne
         oColonne = False
         SplashForm.Show()
         Try
-            TipologiaRinforzo.Close()
+            TRColonneC.Close()
         Catch ex As Exception
 
         End Try
@@ -697,9 +703,9 @@ Public Class MFColonne
                 nV2 = "https://updates.example/stone_es/GaldaRel_Setup_es_v"
 
             End If
-            If Convert.ToDouble(localVersion) < Convert.ToDouble(updatedVersion) Then
+            If New Version(localVersion) < New Version(updatedVersion) Then
                 If MessageBox.Show(msg, ttl, MessageBoxButtons.YesNo, MessageBoxIcon.Information) = DialogResult.Yes Then
-                    Process.Start(nV2 & updatedVersion & ".exe")
+                    Process.Start(nV2 & updatedVersion.Trim() & ".exe")
                     Me.Close()
                 End If
 

@@ -99,7 +99,7 @@ Partial Public Class MainForm
             Ef = Ef_Global
             fm = fm_Global
             eps = 0.0035
-            Af = nsRete * Aa * nsRete_Global * Lw * 1000 - 10
+            Af = Aa * Lw * 1000
             ' epstrac is 0.9·epsu/1.5, capped at 0.004. For example, epsu 0.005 gives 0.003, and
             ' epsu 0.01 gives 0.006, which is capped to 0.004.
             Dim epstrac As Double = Math.Min(0.9 * epsu_Global / 1.5, 0.004)
@@ -126,13 +126,13 @@ Partial Public Class MainForm
             'Excursion
             Dim epsm1 As Double = epstrac * yn1 / (tw * 1000 - yn1)
             '
-            yn1_global = yn1Res
-            M1d_global = M1dRes
-            Mrd1_global = Mrd1Res
-            em1_global = em1Res
+            yn1_global = yn1
+            M1d_global = Mld1
+            Mrd1_global = Mrd1
+            em1_global = epsm1
             '
             'Controllo innesco crisi
-            If em1Res > eps Then
+            If epsm1 > eps Then
                 bricCR1 = True
                 Console.WriteLine("SCHIACCIAMENTO CLS")
             End If
@@ -146,6 +146,9 @@ Partial Public Class MainForm
             'Calcolo momento alla base (trazione rinforzo)
 
             yn2 = (Af * Ef * epstrac + Nsdbase * 1000) / (0.85 * fm * 0.7 * Lw * 1000)
+            ' FmRif is the crushing-case masonry force per metre of wall; the compressed depth
+            ' scales it from yn1 to yn2.
+            FmRif = Fm1 / Lw
             Fm2 = FmRif / yn1 * yn2 * Lw
             ' yn2 above balances masonry compression against the axial load plus this mesh force
             ' at the capped strain epstrac.
@@ -157,22 +160,22 @@ Partial Public Class MainForm
             Dim epsm2 As Double = eps * (tw * 1000 - yn2) / yn2
             '
             'Variabili globali
-            yn2_global = yn2Res
-            M2d_global = M2dRes
-            Mrd2_global = Mrd2Res
-            em2_global = em2Res
+            yn2_global = yn2
+            M2d_global = Mld2
+            Mrd2_global = Mrd2
+            em2_global = epsm2
             '
             'Controllo innesco crisi
-            If em2Res > epstrac Then
+            If epsm2 > epstrac Then
                 bricCR2 = True
                 Console.WriteLine("TRAZIONE RETE")
             End If
-            Console.WriteLine("yn2: " & yn2Res)
-            Console.WriteLine("Fm2: " & Fm2Res)
-            Console.WriteLine("Ff2: " & FF2Res)
-            Console.WriteLine("Mld2: " & M2dRes)
-            Console.WriteLine("Mrd2: " & Mrd2Res)
-            Console.WriteLine("epsm2: " & em2Res)
+            Console.WriteLine("yn2: " & yn2)
+            Console.WriteLine("Fm2: " & Fm2)
+            Console.WriteLine("Ff2: " & FF2)
+            Console.WriteLine("Mld2: " & Mld2)
+            Console.WriteLine("Mrd2: " & Mrd2)
+            Console.WriteLine("epsm2: " & epsm2)
             '
             'Calcolo momento in sommita' (schiacciamento muratura)
 
@@ -196,7 +199,7 @@ Partial Public Class MainForm
             'Calcolo momento in sommita' (trazione rinforzo)
 
             yn2top = (Af * Ef * epstrac + Nsdtop * 1000) / (0.85 * fm * 0.7 * Lw * 1000)
-            Fm2top = Fm2top / yn1top * yn2top * Lw
+            Fm2top = Fm1top / yn1top * yn2top
             FF2top = Af * Ef * epstrac / 1000
             Mld2top = Fm2top * (tw / 2 - 0.7 * (yn2top / 1000) / 2) + FF2top * (tw / 2)
             Mrd2top = M0Rtop + 0.5 * (Mld2top - M0Rtop)
@@ -457,8 +460,8 @@ Partial Public Class MainForm
 
         Dim testoModifica As String
         Dim cartella As String
-        ' With an unrecognised lang, cartella stays Nothing and CreateDirectory throws. The empty
-        ' Catch below then drops the save without a message, as it does for any I/O failure.
+        ' With an unrecognised lang, cartella stays Nothing and CreateDirectory throws. The Catch
+        ' below then reports that the file could not be saved, as it does for any I/O failure.
         Try
 
             If lang = "it-IT" Then
@@ -539,7 +542,13 @@ Partial Public Class MainForm
             End If
 
         Catch ex As Exception
-
+            If lang = "it-IT" Then
+                MessageBoxEx.Show("Impossibile salvare il file.", "ATTENZIONE")
+            ElseIf lang = "en-EN" Then
+                MessageBoxEx.Show("Unable to save the file.", "ATTENTION")
+            ElseIf lang = "es-ES" Then
+                MessageBoxEx.Show("No se puede guardar el archivo.", "ATENCIÓN")
+            End If
         End Try
 
     End Sub

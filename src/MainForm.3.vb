@@ -246,9 +246,9 @@ Partial Public Class MainForm
                 questiontitle = "Actualización del software"
                 setuplink = "https://updates.example/stone_es/GaldaRel_Setup_es_v"
             End If
-            If Convert.ToDouble(localversion) < Convert.ToDouble(updatedversion) Then
+            If New Version(localversion) < New Version(updatedversion) Then
                 If MessageBox.Show(question, questiontitle, MessageBoxButtons.YesNo, MessageBoxIcon.Information) = DialogResult.Yes Then
-                    Process.Start(setuplink + updatedversion + ".exe")
+                    Process.Start(setuplink + updatedversion.Trim() + ".exe")
                     Me.Close()
                 End If
             Else

@@ -289,8 +289,8 @@ Partial Public Class MainForm
             ' epsf.
             epsf = etam / yn * (hinf - yn)
             If (epsf <= tau_dt) Then
-                ' Mrd is not assigned in this branch, so it is 0 here and every term containing it
-                ' drops out.
+                ' Mrd holds the strain ratio etak over the reinforcement strain, here epsf itself.
+                Mrd = (etak / epsf)
                 Ngom = (tw * fm / 12) * ((2 * hinf * yn * Mrd * (2 * Mrd + 3)) + ((3 * Hw) * (yn * (2 + Mrd) - (Mrd * hinf))) - (2 * Math.Pow(yn, 2) * (Math.Pow(Mrd, 2) + 3 + (3 * Mrd))) - (2 * Math.Pow(Mrd, 2) * Math.Pow(hinf, 2)))
                 Mrd_gom = (Ngom + tau_dt * EFt * n1 * tf * ((hinf - yn) / 12) * ((2 * yn) + (4 * hinf) - (3 * Hw))) / (Math.Pow(10, 6))
 

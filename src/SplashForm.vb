@@ -74,10 +74,10 @@ Public Class SplashForm
             Console.WriteLine("UpdatedVersion: " & dwVersion)
             Console.WriteLine("LocalVersion: " & LocalVersion)
 
-            If Convert.ToDouble(LocalVersion) < Convert.ToDouble(dwVersion) Then
+            If New Version(LocalVersion) < New Version(dwVersion) Then
 
                 If MessageBox.Show(Scaricai, NVers, MessageBoxButtons.YesNo, MessageBoxIcon.Information) = DialogResult.Yes Then
-                    Process.Start(link & dwVersion & ".exe")
+                    Process.Start(link & dwVersion.Trim() & ".exe")
                     Me.Close()
                 End If
             End If

@@ -33,8 +33,8 @@ Public Class TMColonne
         ' ones added in TMColonne_Load.
         If (LvlConCB.SelectedItem = CC1) Then
             ' Knowledge level 1 gives a confidence factor of 1.35, level 2 gives 1.20 and level 3
-            ' gives 1.00.
-            FC_TB.Text = "1,35"
+            ' gives 1.00, written with the current culture's decimal separator.
+            FC_TB.Text = (1.35).ToString("N2")
             fdTB.Enabled = True
             tauTB.Enabled = True
             EM_TB.Enabled = True
@@ -42,7 +42,7 @@ Public Class TMColonne
             w_TB.Enabled = True
 
         ElseIf (LvlConCB.SelectedItem = CC2) Then
-            FC_TB.Text = "1,20"
+            FC_TB.Text = (1.2).ToString("N2")
             fdTB.Enabled = True
             tauTB.Enabled = True
             EM_TB.Enabled = True
@@ -50,7 +50,7 @@ Public Class TMColonne
             w_TB.Enabled = True
 
         ElseIf (LvlConCB.SelectedItem = CC3) Then
-            FC_TB.Text = "1,00"
+            FC_TB.Text = (1.0).ToString("N2")
             fdTB.Enabled = True
             tauTB.Enabled = True
             EM_TB.Enabled = True
@@ -59,7 +59,7 @@ Public Class TMColonne
 
         End If
         ' The confidence factor goes to the global on every level change, not only on save. The
-        ' text uses a comma decimal and is read back with the current culture.
+        ' text is written and read back with the current culture.
         FCCol_Global = Convert.ToDouble(FC_TB.Text)
 
         Try
@@ -137,6 +137,7 @@ Public Class TMColonne
             CC1 = "LC1"
             CC2 = "LC2"
             CC3 = "LC3"
+            elencoMateriali = New String() {"Tufo", "Mattoni", "Macco"}
         ElseIf lang = "en-EN" Then
             Retta = "Rectangular"
             Circ = "Circular"
@@ -222,9 +223,9 @@ Public Class TMColonne
         ' Chiusura finestra
         If contatore = UBound(elencocontrollo) + 1 Then
             Try
-                ' Any text that does not parse throws inside this block, and the catch swallows
-                ' it. The dialog then stays open, and any globals assigned before the failure keep
-                ' their new values.
+                ' Any text that does not parse throws inside this block, and the catch reports it.
+                ' The dialog then stays open, and any globals assigned before the failure keep
+                ' their new values until the next save.
                 fmdCol_Global = Convert.ToDouble(fdTB.Text)
                 tauCol_Global = Convert.ToDouble(tauTB.Text)
                 ECol_Global = Convert.ToDouble(EM_TB.Text)
@@ -272,7 +273,13 @@ Public Class TMColonne
                 Me.Hide()
 
             Catch ex As Exception
-
+                If lang = "it-IT" Then
+                    MessageBoxEx.Show("Impossibile salvare i dati. Controllare i dati immessi.", "ATTENZIONE")
+                ElseIf lang = "en-EN" Then
+                    MessageBoxEx.Show("Unable to save data. Check input data.", "ATTENTION")
+                ElseIf lang = "es-ES" Then
+                    MessageBoxEx.Show("No se pueden guardar los datos. Compruebe los datos de entrada.", "ATENCIÓN")
+                End If
             End Try
 
         Else

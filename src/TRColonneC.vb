@@ -82,16 +82,9 @@ Public Class TRColonneC
 
             If oColonne = True Then
                 ' Only these two fields are checked; if any Convert call below throws, the Catch
-                ' swallows it, the dialog stays open, and the globals set before the failure keep
-                ' their new values.
+                ' reports it, the dialog stays open, the main window keeps its values, and the
+                ' globals set before the failure keep their new values.
                 If nsTB.Text <> "" And tmatTB.Text <> "" Then
-
-                    MFColonne.ProdTB.Text = ProdCB.Text
-                    MFColonne.MaltaTB.Text = TipMaltaCB.Text
-
-                    MFColonne.AnTB.Text = AnTB.Text
-                    MFColonne.DMagliaTB.Text = DMagliaTB.Text
-                    MFColonne.SelRinfBT.Text = edit
 
                     'passaggio variabili per disegno
                     fT_Global = Convert.ToDouble(fTTB.Text)
@@ -102,6 +95,13 @@ Public Class TRColonneC
                     nl_Global = Convert.ToInt16(nsTB.Text)
                     tf_Global = Convert.ToDouble(tfTB.Text)
                     tmat_Global = Convert.ToDouble(tmatTB.Text)
+
+                    MFColonne.ProdTB.Text = ProdCB.Text
+                    MFColonne.MaltaTB.Text = TipMaltaCB.Text
+
+                    MFColonne.AnTB.Text = AnTB.Text
+                    MFColonne.DMagliaTB.Text = DMagliaTB.Text
+                    MFColonne.SelRinfBT.Text = edit
 
                     ' The factor is chosen by comparing the selected text with the localized
                     ' labels, so these strings must match the lists loaded in
@@ -153,7 +153,13 @@ Public Class TRColonneC
             End If
 
         Catch ex As Exception
-
+            If lang = "it-IT" Then
+                DevComponents.DotNetBar.MessageBoxEx.Show("Impossibile salvare i dati. Controllare i dati immessi.", "ATTENZIONE")
+            ElseIf lang = "en-EN" Then
+                DevComponents.DotNetBar.MessageBoxEx.Show("Unable to save data. Check input data.", "ATTENTION")
+            ElseIf lang = "es-ES" Then
+                DevComponents.DotNetBar.MessageBoxEx.Show("No se pueden guardar los datos. Compruebe los datos de entrada.", "ATENCIÓN")
+            End If
         End Try
     End Sub
 
@@ -166,7 +172,7 @@ Public Class TRColonneC
     Private Sub nsTB_KeyPress(sender As Object, e As KeyPressEventArgs) Handles nsTB.KeyPress
         Dim dato As Int16 = Asc(e.KeyChar)
 
-        ' Only digits 1 to 9 and codes 8 and 24 pass; any other key becomes Chr(0). For example,
+        ' Only digits and codes 8 and 24 pass; any other key becomes Chr(0). For example,
         ' "5" (53) passes and "a" (97) is replaced.
         If dato < 48 And dato <> 24 And dato <> 8 Then
             dato = 0
@@ -174,8 +180,8 @@ Public Class TRColonneC
             dato = 0
         End If
 
-        ' Zero is always rejected, so the layer count cannot start with or contain 0.
-        If e.KeyChar = "0" Then
+        ' Zero is rejected in first place only, so the layer count cannot start with 0.
+        If e.KeyChar = "0" And nsTB.SelectionStart = 0 Then
             dato = 0
         End If
 

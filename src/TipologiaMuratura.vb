@@ -109,6 +109,9 @@ Public Class TipologiaMuratura
         ElseIf lang = "en-EN" Then
             Materiali = New String(2) {"Tuff", "Bricks", "Macco"}
 
+        ElseIf lang = "it-IT" Then
+            Materiali = New String(2) {"Tufo", "Mattoni", "Macco"}
+
         End If
 
         'Condizione Per La Selezione Della Lingua
@@ -323,7 +326,13 @@ Public Class TipologiaMuratura
                 Me.Hide()
 
             Catch ex As Exception
-
+                If lang = "it-IT" Then
+                    MessageBoxEx.Show("Impossibile salvare i dati. Controllare i dati immessi.", "ATTENZIONE")
+                ElseIf lang = "en-EN" Then
+                    MessageBoxEx.Show("Unable to save data. Check input data.", "ATTENTION")
+                ElseIf lang = "es-ES" Then
+                    MessageBoxEx.Show("No se pueden guardar los datos. Compruebe los datos de entrada.", "ATENCIÓN")
+                End If
             End Try
 
         Else

@@ -140,9 +140,19 @@ Public Class TipologiaRinforzo
                 ' and a warning is shown.
                 If nsTB.Text <> "" And dfTB.Text <> "" And TB_nsRete.Text <> "" Then
 
-                    ' The form fields are written before the conversions below. If a conversion
-                    ' throws, the form already shows the new values, the globals are only partly
-                    ' updated, and the dialog stays open.
+                    ' The conversions come before the form fields are written. If a conversion
+                    ' throws, the Catch reports it, the main window keeps its values, the globals
+                    ' are only partly updated, and the dialog stays open.
+                    VariabiliGlobali.fT_Global = Convert.ToDouble(fTTB.Text)
+                    VariabiliGlobali.epsu_Global = Convert.ToDouble(epsuTB.Text)
+                    VariabiliGlobali.Ef_Global = Convert.ToDouble(EfTB.Text)
+                    VariabiliGlobali.An_Global = Convert.ToDouble(AnTB.Text)
+                    ' Convert.ToInt16 overflows above 32767, which the Catch reports.
+                    VariabiliGlobali.nl_Global = Convert.ToInt16(nsTB.Text)
+                    VariabiliGlobali.tf_Global = Convert.ToDouble(tfTB.Text)
+                    VariabiliGlobali.df_Global = Convert.ToDouble(dfTB.Text)
+                    VariabiliGlobali.nsrete_Global = Convert.ToDouble(TB_nsRete.Text)
+
                     MainForm.ProdTB.Text = ProdCB.Text
                     MainForm.MaltaTB.Text = TipMaltaCB.Text
                     MainForm.EfTB.Text = EfTB.Text
@@ -151,17 +161,6 @@ Public Class TipologiaRinforzo
                     MainForm.AnTB.Text = AnTB.Text
                     MainForm.DMagliaTB.Text = DMagliaTB.Text
                     MainForm.SelRinfBT.Text = editIt
-
-                    VariabiliGlobali.fT_Global = Convert.ToDouble(fTTB.Text)
-                    VariabiliGlobali.epsu_Global = Convert.ToDouble(epsuTB.Text)
-                    VariabiliGlobali.Ef_Global = Convert.ToDouble(EfTB.Text)
-                    VariabiliGlobali.An_Global = Convert.ToDouble(AnTB.Text)
-                    ' Convert.ToInt16 overflows above 32767. The exception goes to the empty Catch
-                    ' and nothing is reported.
-                    VariabiliGlobali.nl_Global = Convert.ToInt16(nsTB.Text)
-                    VariabiliGlobali.tf_Global = Convert.ToDouble(tfTB.Text)
-                    VariabiliGlobali.df_Global = Convert.ToDouble(dfTB.Text)
-                    VariabiliGlobali.nsrete_Global = Convert.ToDouble(TB_nsRete.Text)
 
                     ' This matches SelectedItem by its exact text, so these strings must stay
                     ' identical to the lists filled in Load for the same language. If no exposure
@@ -224,18 +223,18 @@ Public Class TipologiaRinforzo
             If VariabiliGlobali.oColonne = True Then
                 If nsTB.Text <> "" Then
 
-                    MFColonne.ProdTB.Text = ProdCB.Text
-                    MFColonne.MaltaTB.Text = TipMaltaCB.Text
-                    MFColonne.AnTB.Text = AnTB.Text
-                    MFColonne.DMagliaTB.Text = DMagliaTB.Text
-                    MFColonne.SelRinfBT.Text = editIt
-
                     VariabiliGlobali.fT_Global = Convert.ToDouble(fTTB.Text)
                     VariabiliGlobali.epsu_Global = Convert.ToDouble(epsuTB.Text)
                     VariabiliGlobali.Ef_Global = Convert.ToDouble(EfTB.Text)
                     VariabiliGlobali.An_Global = Convert.ToDouble(AnTB.Text)
                     VariabiliGlobali.nl_Global = Convert.ToInt16(nsTB.Text)
                     VariabiliGlobali.tf_Global = Convert.ToDouble(tfTB.Text)
+
+                    MFColonne.ProdTB.Text = ProdCB.Text
+                    MFColonne.MaltaTB.Text = TipMaltaCB.Text
+                    MFColonne.AnTB.Text = AnTB.Text
+                    MFColonne.DMagliaTB.Text = DMagliaTB.Text
+                    MFColonne.SelRinfBT.Text = editIt
 
                     If EsposCB.SelectedItem = interIt Then
                         If MatRCB.SelectedItem = vetIt Then
@@ -282,6 +281,13 @@ Public Class TipologiaRinforzo
             End If
 
         Catch ex As Exception
+            If VariabiliGlobali.lang = "it-IT" Then
+                MessageBoxEx.Show("Impossibile salvare i dati. Controllare i dati immessi.", "ATTENZIONE")
+            ElseIf VariabiliGlobali.lang = "en-EN" Then
+                MessageBoxEx.Show("Unable to save data. Check input data.", "ATTENTION")
+            ElseIf VariabiliGlobali.lang = "es-ES" Then
+                MessageBoxEx.Show("No se pueden guardar los datos. Compruebe los datos de entrada.", "ATENCIÓN")
+            End If
         End Try
 
     End Sub
@@ -293,6 +299,7 @@ Public Class TipologiaRinforzo
     ''' <summary>
     ''' Keys.D0 to Keys.D9 are character codes 48 to 57 and Keys.Back is 8, so only digits,
     ''' backspace and code 24 get through. Setting KeyChar to Chr(0) swallows the key.
+    ''' A zero is refused only as the first digit.
     ''' </summary>
     Private Sub nsTB_KeyPress(sender As Object, e As KeyPressEventArgs) Handles nsTB.KeyPress, TB_nsRete.KeyPress
         Dim ascicode As Short = Asc(e.KeyChar)
@@ -303,9 +310,9 @@ Public Class TipologiaRinforzo
             ascicode = 0
         End If
 
-        ' The digit 0 is refused anywhere in the field, not just first. Only values written with
-        ' digits 1 to 9 can be typed, so 10 cannot be entered.
-        If e.KeyChar = "0" Then
+        ' The digit 0 is refused in first place only, so a count cannot start with it but 10 can
+        ' be typed.
+        If e.KeyChar = "0" And CType(sender, TextBox).SelectionStart = 0 Then
             ascicode = 0
         End If
 

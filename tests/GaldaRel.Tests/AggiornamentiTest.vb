@@ -42,7 +42,14 @@ Public Class AggiornamentiTest
         pareti.Show()
         Dim messaggi = Clicca(Sub() pareti.ControlloAggiornamentiToolStripMenuItem.PerformClick())
         Assert.That(messaggi, [Is].EqualTo({": Su software está actualizado."}))
+
+        ' An older release with three parts is no update, from the menu or at the start.
+        Pubblica("0.9.1")
+        messaggi = Clicca(Sub() pareti.ControlloAggiornamentiToolStripMenuItem.PerformClick())
+        Assert.That(messaggi, [Is].EqualTo({": Su software está actualizado."}))
         pareti.Hide()
+        Assert.That(Clicca(Sub() MyProject.Forms.SplashForm.Show()), [Is].Empty)
+        MyProject.Forms.SplashForm.Close()
     End Sub
 
     <Test, Order(2)>

@@ -101,18 +101,56 @@ Public Class ColonneTest
         Dim prima = Clicca(Sub() Finestra.ConfBT.PerformClick())
         Assert.That(prima, [Is].EqualTo({"ATENCIÓN: Introduzca primero las características de la mampostería y el refuerzo."}))
 
+        ' The masonry saved, the reinforcement not chosen: the check still warns.
         Finestra.PannelloN1ToolStripMenuItem.PerformClick()
+        MyProject.Forms.TRColonneC.Close()
+        Assert.That(Clicca(Sub() Finestra.ConfBT.PerformClick()), [Is].EqualTo(prima))
+        Assert.That(Finestra.ConfLBL.Visible, [Is].False)
+
         Finestra.SelezionaMuraturaToolStripMenuItem.PerformClick()
         Dim muratura = MyProject.Forms.TMColonne
         muratura.DiamColTB.Text = ""
         Dim messaggi = Clicca(Sub() muratura.SaveTipMurBT.PerformClick())
         Assert.That(messaggi, [Is].EqualTo({"ATENCIÓN: Completa los espacios en blanco."}))
         Assert.That(muratura.ActiveControl, [Is].SameAs(muratura.DiamColTB))
+        muratura.DiamColTB.Text = " "
+        Dim errore = Clicca(Sub() muratura.SaveTipMurBT.PerformClick())
+        Assert.That(errore, [Is].EqualTo({"ATENCIÓN: No se pueden guardar los datos. Compruebe los datos de entrada."}))
 
         Dim rinforzo = MyProject.Forms.TRColonneC
         Finestra.SelRinfBT.PerformClick()
         rinforzo.tmatTB.Text = ""
         Assert.That(Clicca(Sub() rinforzo.SaveEditRinfBT.PerformClick()), [Is].EqualTo({"ATENCIÓN: Completa los espacios en blanco."}))
+        rinforzo.nsTB.Text = "40000"
+        rinforzo.tmatTB.Text = "30"
+        Assert.That(Clicca(Sub() rinforzo.SaveEditRinfBT.PerformClick()), [Is].EqualTo(errore))
+        Assert.That(Finestra.SelRinfBT.Text, [Is].EqualTo("Selecciona..."))
+
+        ' Exit closes the reinforcement window too.
+        Clicca(Sub() Finestra.EsciToolStripMenuItem.PerformClick())
+        Assert.That(rinforzo.Visible, [Is].False)
+    End Sub
+
+    <Test>
+    Public Sub MuraturaInItalianoConIlPuntoDecimale()
+        Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
+        lang = "it-IT"
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+        Dim parete = MyProject.Forms.TipologiaMuratura
+        Dim colonna = MyProject.Forms.TMColonne
+        Try
+            parete.Show()
+            colonna.Show()
+            Assert.That(parete.MatCB.Items, [Is].EqualTo({"Tufo", "Mattoni", "Macco"}))
+            Assert.That(colonna.MatCB.Items, [Is].EqualTo({"Tufo", "Mattoni", "Macco"}))
+            ' LC1 gives FC 1.35, written and read back with the decimal point.
+            Assert.That(FCCol_Global, [Is].EqualTo(1.35))
+        Finally
+            parete.Close()
+            colonna.Close()
+            lang = "es-ES"
+            Threading.Thread.CurrentThread.CurrentCulture = cultura
+        End Try
     End Sub
 
     <Test>
@@ -134,6 +172,11 @@ Public Class ColonneTest
         Assert.That({MyProject.Forms.TRColonneC.nsTB.Text, MyProject.Forms.TRColonneC.tmatTB.Text}, [Is].EqualTo({"1", "30"}))
         Assert.That({GCol_Global, AmCol_Global, rcCol_Global, NsdCol_Global, tmat_Global}, [Is].EqualTo({416.67, 62500, 30, 200, 30}))
         Assert.That({Finestra.TipModBTX.Text, Finestra.SelRinfBT.Text}, [Is].EqualTo({"Editar", "Editar"}))
+
+        Using bloccato As New IO.FileStream(file, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None)
+            Dim messaggi = Clicca(Sub() Finestra.SalvaConNomeToolStripMenuItem.PerformClick(), SovrascriviFile(file))
+            Assert.That(messaggi.Last(), [Is].EqualTo("ATENCIÓN: No se puede guardar el archivo."))
+        End Using
         IO.File.Delete(file)
     End Sub
 

@@ -53,6 +53,16 @@ Friend Module Dialoghi
                End Sub
     End Function
 
+    ''' <summary>
+    ''' Answers the file dialog as ScegliFile does, once the timer's tick has returned, so that the
+    ''' question whether to replace the file, which its Save button opens, is answered OK in turn.
+    ''' </summary>
+    Function SovrascriviFile(percorso As String) As Action(Of Form)
+        Return Sub(f)
+                   If Controlli(f).OfType(Of ComboBox)().Any() Then f.BeginInvoke(ScegliFile(percorso), f) Else f.DialogResult = DialogResult.OK
+               End Sub
+    End Function
+
     Function Controlli(c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Controlli(x)))
     End Function

@@ -44,16 +44,38 @@ Public Class ParetiTest
         Assert.That(Mrd0_Global, [Is].EqualTo(27.729).Within(0.001))
         Assert.That(Mrd_Global, [Is].EqualTo(60.154).Within(0.001))
         Assert.That(Finestra.PFLBL.Text, [Is].EqualTo("VERIFICACIÓN CONFORME"))
-        ' Overturning: M0 = N·tw/2, and the base shear 17.53 kN falls short of Vsd 27 kN.
+        ' Overturning: M0 = N·tw/2, mesh area tf·Lw = 59.7 mm². When the mesh reaches its strain
+        ' limit the masonry force balances N and the mesh force: Fm2 = 290 + 43.21 kN.
         Assert.That(M0dtop_Global, [Is].EqualTo(22).Within(0.001))
         Assert.That(M0dbase_Global, [Is].EqualTo(58).Within(0.001))
-        Assert.That(Mrdtop_Global, [Is].EqualTo(29.420).Within(0.001))
-        Assert.That(Mrdbase_Global, [Is].EqualTo(32.597).Within(0.001))
-        Assert.That(Vrdmtop_Global, [Is].EqualTo(53.773).Within(0.001))
-        Assert.That(Vrdmbase_Global, [Is].EqualTo(17.531).Within(0.001))
-        Assert.That(Finestra.RibSemLBL.Text, [Is].EqualTo("VERIFICACIÓN NO CONFORME"))
+        Assert.That({yn1_global, M1d_global, Mrd1_global}, [Is].EqualTo({260.677, 37.780, 47.890}).Within(0.001))
+        Assert.That(em1_global, [Is].EqualTo(0.0074841).Within(0.0000001))
+        Assert.That({yn2_global, M2d_global, Mrd2_global}, [Is].EqualTo({280.005, 42.628, 50.314}).Within(0.001))
+        Assert.That(em2_global, [Is].EqualTo(0.0014999).Within(0.0000001))
+        Assert.That(Mrdtop_Global, [Is].EqualTo(30.499).Within(0.001))
+        Assert.That(Mrdbase_Global, [Is].EqualTo(50.314).Within(0.001))
+        Assert.That(Vrdmtop_Global, [Is].EqualTo(56.084).Within(0.001))
+        Assert.That(Vrdmbase_Global, [Is].EqualTo(106.775).Within(0.001))
+        Assert.That(Finestra.RibSemLBL.Text, [Is].EqualTo("VERIFICACIÓN CONFORME"))
         Assert.That(FC_Global, [Is].EqualTo(1.0))
         Assert.That(Finestra.GenRelazioneBT.Enabled, [Is].True)
+    End Sub
+
+    <Test>
+    Public Sub CarichiAltiPassanoAllAltroRamo()
+        Esempio()
+        Finestra.TipModBTX.PerformClick()
+        Dim muratura = MyProject.Forms.TipologiaMuratura
+        muratura.NedTB.Text = "500"
+        muratura.NsdtopTB.Text = "290"
+        muratura.SaveTipMurBT.PerformClick()
+        Finestra.VerPF.PerformClick()
+        Finestra.RibBT.PerformClick()
+
+        ' Ned 500 kN keeps the mesh strain under tau_dt; the two branches meet at tau_dt, 111.64 kNm.
+        Assert.That(Mrd_Global, [Is].EqualTo(104.231).Within(0.001))
+        ' The base's axial load at the top too: the top takes the mesh-tension case, as the base does.
+        Assert.That({Mrdtop_Global, Vrdmtop_Global}, [Is].EqualTo({50.314, 106.775}).Within(0.001))
     End Sub
 
     <Test>
@@ -77,9 +99,9 @@ Public Class ParetiTest
 
         Finestra.DetailsRibBT.PerformClick()
         Dim rib = MyProject.Forms.DettagliRibaltamento
-        Assert.That({rib.VrdmbaseTB.Text, rib.Vsd2TB.Text}, [Is].EqualTo({"17,5", "27,0"}))
-        Assert.That(rib.VRBASELBL.Text, [Is].EqualTo("VERIFICACIÓN NO CONFORME"))
-        Assert.That(rib.VRBASELBL.ForeColor, [Is].EqualTo(Drawing.Color.Red))
+        Assert.That({rib.VrdmbaseTB.Text, rib.Vsd2TB.Text}, [Is].EqualTo({"106,8", "27,0"}))
+        Assert.That(rib.VRBASELBL.Text, [Is].EqualTo("VERIFICACIÓN CONFORME"))
+        Assert.That(rib.VRBASELBL.ForeColor, [Is].EqualTo(Drawing.Color.Green))
         For Each f As Form In {taglio, pf, rib}
             f.Close()
         Next
@@ -105,6 +127,11 @@ Public Class ParetiTest
         Dim messaggi = Clicca(Sub() muratura.SaveTipMurBT.PerformClick())
         Assert.That(messaggi, [Is].EqualTo({"ATENCIÓN: Completa los espacios en blanco."}))
         Assert.That(muratura.ActiveControl, [Is].SameAs(muratura.AltezzPannTB))
+        Assert.That(muratura.Visible, [Is].True)
+
+        muratura.AltezzPannTB.Text = " "
+        messaggi = Clicca(Sub() muratura.SaveTipMurBT.PerformClick())
+        Assert.That(messaggi, [Is].EqualTo({"ATENCIÓN: No se pueden guardar los datos. Compruebe los datos de entrada."}))
         Assert.That(muratura.Visible, [Is].True)
     End Sub
 
@@ -146,9 +173,14 @@ Public Class ParetiTest
         Dim messaggi = Clicca(Sub() rinforzo.SaveEditRinfBT.PerformClick())
         Assert.That(messaggi, [Is].EqualTo({"ATENCIÓN: Completa los espacios en blanco."}))
 
-        rinforzo.nsTB.Text = "2"
+        rinforzo.nsTB.Text = "40000"
         rinforzo.TB_nsRete.Text = "1"
         rinforzo.dfTB.Text = "250"
+        messaggi = Clicca(Sub() rinforzo.SaveEditRinfBT.PerformClick())
+        Assert.That(messaggi, [Is].EqualTo({"ATENCIÓN: No se pueden guardar los datos. Compruebe los datos de entrada."}))
+        Assert.That({Finestra.ProdTB.Text, Finestra.SelRinfBT.Text}, [Is].EqualTo({"", "Seleccionar..."}))
+
+        rinforzo.nsTB.Text = "2"
         rinforzo.EsposCB.SelectedItem = "Esternos"
         rinforzo.SaveEditRinfBT.PerformClick()
 
@@ -192,6 +224,11 @@ Public Class ParetiTest
                     [Is].EqualTo({"Vidrio", "VELVODOR MESH GLASS 320", "2", "1", "1350"}))
         Assert.That({Msdbase_Global, VsdRib_Global, df_Global, nsrete_Global}, [Is].EqualTo({33.2, 27, 1350, 1}))
         Assert.That({Finestra.TipModBTX.Text, Finestra.SelRinfBT.Text}, [Is].EqualTo({"Editar", "Editar"}))
+
+        Using bloccato As New IO.FileStream(file, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None)
+            Dim messaggi = Clicca(Sub() Finestra.SalvaConNomeToolStripMenuItem.PerformClick(), SovrascriviFile(file))
+            Assert.That(messaggi.Last(), [Is].EqualTo("ATENCIÓN: No se puede guardar el archivo."))
+        End Using
         IO.File.Delete(file)
     End Sub
 

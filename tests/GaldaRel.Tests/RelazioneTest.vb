@@ -37,10 +37,10 @@ Public Class RelazioneTest
         For Each riga In {"fm = 2,00 N/mm²", "w = 18,00 kN/m³", "Producto: VELVODOR MESH GLASS 320", "Ef = 180930 N/mm²",
                           "Verificación a cortante", "Vt = 84,7 kN", "Vt,c = 270,0 kN",
                           "Verificación a presoflexión", "Mrd = 60,2 kNm", "yn0 = 87,5 mm",
-                          "Verificación a vuelco", "Vrd,base = 17,5 kN", "VERIFICACIÓN NO CONFORME"}
+                          "Verificación a vuelco", "Vrd,base = 106,8 kN"}
             Assert.That(testo, Does.Contain(riga & vbCr))
         Next
-        Assert.That(testo.Split(vbCr).Count(Function(r) r = "VERIFICACIÓN CONFORME"), [Is].EqualTo(2))
+        Assert.That(testo.Split(vbCr).Count(Function(r) r = "VERIFICACIÓN CONFORME"), [Is].EqualTo(3))
         Assert.That(FinestraDiWord().Controls(0).Text, Does.Contain("Vt = 84,7 kN"))
 
         FinestraDiWord().Close()
