@@ -18,7 +18,7 @@ Public Class MFColonne
 
     End Sub
 
-    Private Sub MainForm_Closed(sender As Object, e As EventArgs) Handles MyBase.Closed
+    Private Sub MFColonne_Closed(sender As Object, e As EventArgs) Handles MyBase.Closed
         Try
             If openWord = True Then
                 oWord.Quit()
@@ -37,7 +37,7 @@ Public Class MFColonne
         Application.Exit()
     End Sub
 
-    Private Sub RibBT_Click(sender As Object, e As EventArgs) Handles ConfBT.Click
+    Private Sub ConfBT_Click(sender As Object, e As EventArgs) Handles ConfBT.Click
         Dim Modifica As String
         Dim ConfermaSoddisfatta As String
         Dim ConfermaNonSoddisfatta As String
@@ -539,19 +539,19 @@ Public Class MFColonne
         Try
             Dim lvl As String
             Dim shape As String
-            Dim storia As String
+            Dim materiale As String
             If lang = "it-IT" Then
                 lvl = "LC3"
                 shape = "Circolare"
-                storia = "Vetro"
+                materiale = "Vetro"
             ElseIf lang = "en-EN" Then
                 lvl = "KL3"
                 shape = "Circular"
-                storia = "Glass"
+                materiale = "Glass"
             ElseIf lang = "es-ES" Then
                 lvl = "NC3"
                 shape = "Circular"
-                storia = "Vidrio"
+                materiale = "Vidrio"
             End If
             Dim namesControlTipoMuratura As Array
 
@@ -565,7 +565,7 @@ Public Class MFColonne
                 {TRColonneC.MatRCB, TRColonneC.ProdCB, TRColonneC.nsTB, TRColonneC.tmatTB}
             Dim inputsTipoMuratura As Array = New Object() {lvl, 4.17, 0.06, 2000, 1200, 17, shape, 3000, 250, 400,
                 250, 125664, 354, 62500, 30, 600}
-            Dim inputsTipoRinforzo As Array = New Object() {storia, "VELVODOR MESH GLASS 320", 1, 30}
+            Dim inputsTipoRinforzo As Array = New Object() {materiale, "VELVODOR MESH GLASS 320", 1, 30}
 
             TMColonne.Show()
             Dim i As Integer
@@ -602,19 +602,19 @@ Public Class MFColonne
 
     Private Sub ColonnaN2ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ColonnaN2ToolStripMenuItem.Click
         Try
-            Dim lvl, shape, storia As String
+            Dim lvl, shape, materiale As String
             If lang = "it-IT" Then
                 lvl = "LC2"
                 shape = "Rettangolare"
-                storia = "Vetro"
+                materiale = "Vetro"
             ElseIf lang = "en-EN" Then
                 lvl = "KL2"
                 shape = "Rectangular"
-                storia = "Glass"
+                materiale = "Glass"
             ElseIf lang = "es-ES" Then
                 lvl = "NC2"
                 shape = "Rectangular"
-                storia = "Vidrio"
+                materiale = "Vidrio"
             End If
             Dim namesControlTipoMuratura As Array
 
@@ -628,7 +628,7 @@ Public Class MFColonne
                 {TRColonneC.MatRCB, TRColonneC.ProdCB, TRColonneC.nsTB, TRColonneC.tmatTB}
             Dim inputsTipoMuratura As Array = New Object() {lvl, 2.67, 0.06, 1250, 416.67, 18, shape, 3000, 250, "",
                 250, "", 354, 62500, 30, 200}
-            Dim inputsTipoRinforzo As Array = New Object() {storia, "VELVODOR MESH GLASS 250", 1, 30}
+            Dim inputsTipoRinforzo As Array = New Object() {materiale, "VELVODOR MESH GLASS 250", 1, 30}
             TMColonne.Show()
 
             Dim i As Integer
@@ -665,7 +665,7 @@ Public Class MFColonne
 
     Private Sub ControllaAggiornamentiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ControllaAggiornamentiToolStripMenuItem.Click
         Try
-            Dim ctxt As New WebClient
+            Dim updatelink As New WebClient
 
             Dim url As String
             If lang = "it-IT" Then
@@ -678,7 +678,7 @@ Public Class MFColonne
                 url = "https://updates.example/stone_es/version.txt"
 
             End If
-            Dim updatedVersion As String = ctxt.DownloadString(url)
+            Dim updatedVersion As String = updatelink.DownloadString(url)
 
             Dim localVersion As String
             localVersion = My.Computer.FileSystem.ReadAllText(My.Application.Info.DirectoryPath & "\bin\system\version.txt")
@@ -686,26 +686,26 @@ Public Class MFColonne
             Console.WriteLine("LocalVersion: " & localVersion)
             Dim msg As String
             Dim ttl As String
-            Dim nV2 As String
+            Dim setuplink As String
             If lang = "it-IT" Then
                 msg = "E' disponibile una nuova versione del software. Vuoi aggiornare ora?"
                 ttl = "Aggiornamento software"
-                nV2 = "https://updates.example/stone/GaldaRel_Setup_v"
+                setuplink = "https://updates.example/stone/GaldaRel_Setup_v"
 
             ElseIf lang = "en-EN" Then
                 msg = "A new software version is available. Would you like to update now?"
                 ttl = "Software Update"
-                nV2 = "https://updates.example/stone_en/GaldaRel_Setup_en_v"
+                setuplink = "https://updates.example/stone_en/GaldaRel_Setup_en_v"
 
             ElseIf lang = "es-ES" Then
                 msg = "Hay una nueva versión de software disponible. ¿Quieres ponerte al día ahora?"
                 ttl = "Actualización del software"
-                nV2 = "https://updates.example/stone_es/GaldaRel_Setup_es_v"
+                setuplink = "https://updates.example/stone_es/GaldaRel_Setup_es_v"
 
             End If
             If New Version(localVersion) < New Version(updatedVersion) Then
                 If MessageBox.Show(msg, ttl, MessageBoxButtons.YesNo, MessageBoxIcon.Information) = DialogResult.Yes Then
-                    Process.Start(nV2 & updatedVersion.Trim() & ".exe")
+                    Process.Start(setuplink & updatedVersion.Trim() & ".exe")
                     Me.Close()
                 End If
 

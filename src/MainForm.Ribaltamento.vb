@@ -11,7 +11,7 @@ Partial Public Class MainForm
     Private Sub RibBT_Click(sender As Object, e As EventArgs) Handles RibBT.Click
 
         'Calcolo momento resistente, taglio resistente, verifica excursion
-        Dim esitoOK, esitoKO As Object
+        Dim esitoOK, esitoKO As String
 
         ' Any exception lands in the Catch and shows a message in the current language. The result
         ' label and buttons then keep their previous state.
@@ -39,8 +39,7 @@ Partial Public Class MainForm
             Dim yn2top, Fm2top, FF2top, Mld2top, Mrd2top, epsm2top As Double
             Dim yntop, ynbase, Fmtop, Fmbase, Mldtop, Mldbase, Mrdtop, Mrdbase As Double
             Dim rad3, kb, gammaFD, fmm, FFDD, EPSFFDD, Nmezz, Vmax, Mmax As Double
-            Dim FmRif, yn1Res, M1dRes, Mrd1Res, em1Res As Double
-            Dim yn2Res, Fm2Res, FF2Res, M2dRes, Mrd2Res, em2Res As Double
+            Dim FmRif As Double
             '
             tw = tw_Global / 1000                                 'Caricamento grandezze in metri anziché millimetri
             Hw = Hw_Global / 1000
@@ -341,14 +340,13 @@ Partial Public Class MainForm
             ' Each of the four checks adds 1 on a pass and subtracts 1 on a fail, so only four
             ' passes reach 4. Equality counts as a pass.
             If cont = 4 Then
-                ' With an unrecognised lang both texts stay Nothing, and CStr of Nothing gives an
-                ' empty label.
-                RibSemLBL.Text = CStr(esitoOK)
+                ' With an unrecognised lang both texts stay Nothing, which gives an empty label.
+                RibSemLBL.Text = esitoOK
                 RibSemLBL.ForeColor = Color.Green
                 RibSemLBL.Location = New Point(29, 59)
                 RibSemLBL.Visible = True
             Else
-                RibSemLBL.Text = CStr(esitoKO)
+                RibSemLBL.Text = esitoKO
                 RibSemLBL.ForeColor = Color.Red
                 RibSemLBL.Location = New Point(13, 59)
                 RibSemLBL.Visible = True

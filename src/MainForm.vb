@@ -27,8 +27,8 @@ Partial Public Class MainForm
             ' Every running process named WORD gets a close request, not only the one opened here.
             ' A document with unsaved changes may still prompt before closing.
             proc = Process.GetProcessesByName("WORD")
-            For Each gigi As Process In proc
-                gigi.CloseMainWindow()
+            For Each p As Process In proc
+                p.CloseMainWindow()
             Next
 
         Catch ex As Exception
@@ -47,27 +47,27 @@ Partial Public Class MainForm
     Private Sub TaglioBT_Click(sender As Object, e As EventArgs) Handles TaglioBT.Click
 
 
-        Dim integer_ As String
-        Dim integer_satisfied As Object
-        Dim integer_notsatisfied As Object
+        Dim modifica As String
+        Dim esitoOK As String
+        Dim esitoKO As String
 
         If (lang = "it-IT") Then
-            integer_ = "Modifica"
-            integer_satisfied = "VERIFICA SODDISFATTA"
-            integer_notsatisfied = "VERIFICA NON SODDISFATTA"
+            modifica = "Modifica"
+            esitoOK = "VERIFICA SODDISFATTA"
+            esitoKO = "VERIFICA NON SODDISFATTA"
         ElseIf (lang = "en-EN") Then
-            integer_ = "Edit"
-            integer_satisfied = "VERIFICATION SATISFIED"
-            integer_notsatisfied = "VERIFICATION NOT SATISFIED"
+            modifica = "Edit"
+            esitoOK = "VERIFICATION SATISFIED"
+            esitoKO = "VERIFICATION NOT SATISFIED"
         ElseIf (lang = "es-ES") Then
-            integer_ = "Editar"
-            integer_satisfied = "VERIFICACIÓN CONFORME"
-            integer_notsatisfied = "VERIFICACIÓN NO CONFORME"
+            modifica = "Editar"
+            esitoOK = "VERIFICACIÓN CONFORME"
+            esitoKO = "VERIFICACIÓN NO CONFORME"
         End If
 
         ' The button captions double as the "data entered" flag. The check runs only when both
         ' read the localized edit caption; otherwise a warning is shown.
-        If (TipModBTX.Text = integer_ And SelRinfBT.Text = integer_) Then
+        If (TipModBTX.Text = modifica And SelRinfBT.Text = modifica) Then
 
             Dim Lw As Double
             Dim Hw As Double
@@ -163,13 +163,13 @@ Partial Public Class MainForm
 
             If (Vtr_Global >= Ved_Global) Then
                 Me.TaglioLBL.Visible = True
-                Me.TaglioLBL.Text = integer_satisfied
+                Me.TaglioLBL.Text = esitoOK
                 Me.TaglioLBL.ForeColor = Color.Green
                 ' The longer "not satisfied" text is placed further left (X=13 instead of 29).
                 TaglioLBL.Location = New Point(29, 55)
             Else
                 Me.TaglioLBL.Visible = True
-                Me.TaglioLBL.Text = integer_notsatisfied
+                Me.TaglioLBL.Text = esitoKO
                 Me.TaglioLBL.ForeColor = Color.Red
                 TaglioLBL.Location = New Point(13, 55)
             End If

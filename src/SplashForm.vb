@@ -2,7 +2,7 @@ Imports System.ComponentModel
 Imports System.Globalization
 Imports System.IO
 Public Class SplashForm
-    Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles ParBT.Click
+    Private Sub ParBT_Click(sender As Object, e As EventArgs) Handles ParBT.Click
 
         MainForm.Show()
         Me.Hide()
@@ -37,24 +37,23 @@ Public Class SplashForm
         End Try
 
 
-        Dim Scaricai As String
-        Dim NVers As String
+        Dim question As String
         Dim title As String
 
         Dim link As String
 
         Try
             If lang = "it-IT" Then
-                Scaricai = "E' disponibile una nuova versione del software. Vuoi aggiornare ora?"
-                NVers = "Aggiornamento software"
+                question = "E' disponibile una nuova versione del software. Vuoi aggiornare ora?"
+                title = "Aggiornamento software"
                 link = "https://updates.example/stone/GaldaRel_Setup_v"
             ElseIf lang = "en-EN" Then
-                Scaricai = "A new software version is available. Would you like to update now?"
-                NVers = "Software Update"
+                question = "A new software version is available. Would you like to update now?"
+                title = "Software Update"
                 link = "https://updates.example/stone_en/GaldaRel_Setup_en_v"
             ElseIf lang = "es-ES" Then
-                Scaricai = "Hay una nueva versión de software disponible. ¿Quieres ponerte al día ahora?"
-                NVers = "Actualización del software"
+                question = "Hay una nueva versión de software disponible. ¿Quieres ponerte al día ahora?"
+                title = "Actualización del software"
                 link = "https://updates.example/stone_es/GaldaRel_Setup_es_v"
             End If
 
@@ -76,7 +75,7 @@ Public Class SplashForm
 
             If New Version(LocalVersion) < New Version(dwVersion) Then
 
-                If MessageBox.Show(Scaricai, NVers, MessageBoxButtons.YesNo, MessageBoxIcon.Information) = DialogResult.Yes Then
+                If MessageBox.Show(question, title, MessageBoxButtons.YesNo, MessageBoxIcon.Information) = DialogResult.Yes Then
                     Process.Start(link & dwVersion.Trim() & ".exe")
                     Me.Close()
                 End If

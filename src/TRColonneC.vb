@@ -3,7 +3,7 @@
 ''' the shared design values.
 ''' </summary>
 Public Class TRColonneC
-    Private Sub TipologiaRinforzo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub TRColonneC_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Dim mate, malta As Array
             Dim esp As Array
@@ -105,7 +105,7 @@ Public Class TRColonneC
 
                     ' The factor is chosen by comparing the selected text with the localized
                     ' labels, so these strings must match the lists loaded in
-                    ' TipologiaRinforzo_Load. Interna gives 0.9, Esterna 0.8, and an aggressive
+                    ' TRColonneC_Load. Interna gives 0.9, Esterna 0.8, and an aggressive
                     ' environment 0.7, or 0.8 for carbon.
                     If EsposCB.SelectedItem = interna Then
                         If MatRCB.SelectedItem = vetro Then
@@ -174,9 +174,9 @@ Public Class TRColonneC
 
         ' Only digits and codes 8 and 24 pass; any other key becomes Chr(0). For example,
         ' "5" (53) passes and "a" (97) is replaced.
-        If dato < 48 And dato <> 24 And dato <> 8 Then
+        If dato < Keys.D0 And dato <> 24 And dato <> Keys.Back Then
             dato = 0
-        ElseIf dato > 57 Then
+        ElseIf dato > Keys.D9 Then
             dato = 0
         End If
 

@@ -4,12 +4,12 @@ Public Class TipologiaRinforzo
 
     Private Sub TipologiaRinforzo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        Dim provinceIt As Array
-        Dim provinceCol As Array
-        Dim provinceColA As Array
+        Dim materiali As Array
+        Dim malte As Array
+        Dim esposizioni As Array
 
-        Dim valProdotti As Object
-        Dim valCol As Object
+        Dim materiale As Object
+        Dim malta As Object
 
         Try
 
@@ -17,27 +17,27 @@ Public Class TipologiaRinforzo
             ' empty Catch leaves every combo unfilled.
             If VariabiliGlobali.lang = "it-IT" Then
 
-                provinceIt = {"Vetro", "Basalto", "Acciaio"}
-                provinceCol = {"VELVODOR GROUT WALL M15"}
-                provinceColA = {"Interna", "Esterna", "Ambiente aggressivo"}
+                materiali = {"Vetro", "Basalto", "Acciaio"}
+                malte = {"VELVODOR GROUT WALL M15"}
+                esposizioni = {"Interna", "Esterna", "Ambiente aggressivo"}
 
             ElseIf VariabiliGlobali.lang = "en-EN" Then
 
-                provinceIt = {"Glass", "Basalt", "Steel"}
-                provinceCol = {"VELVODOR GROUT WALL M15"}
-                provinceColA = {"Internal", "External", "Aggressive environment"}
+                materiali = {"Glass", "Basalt", "Steel"}
+                malte = {"VELVODOR GROUT WALL M15"}
+                esposizioni = {"Internal", "External", "Aggressive environment"}
 
             ElseIf VariabiliGlobali.lang = "es-ES" Then
 
-                provinceIt = {"Vidrio", "Basalto", "Acero"}
-                provinceCol = {"VELVODOR GROUT WALL M15"}
-                provinceColA = {"Internos", "Esternos", "Medioambiente agresivo"}
+                materiali = {"Vidrio", "Basalto", "Acero"}
+                malte = {"VELVODOR GROUT WALL M15"}
+                esposizioni = {"Internos", "Esternos", "Medioambiente agresivo"}
 
             End If
 
-            For Each valProdotti In provinceIt
+            For Each materiale In materiali
 
-                MatRCB.Items.Add(valProdotti)
+                MatRCB.Items.Add(materiale)
 
             Next
 
@@ -45,17 +45,17 @@ Public Class TipologiaRinforzo
             ' assignment already raises MatRCB_SelectedIndexChanged.
             MatRCB.SelectedItem = MatRCB.Items.Item(0)
 
-            For Each valCol In provinceCol
+            For Each malta In malte
 
-                TipMaltaCB.Items.Add(valCol)
+                TipMaltaCB.Items.Add(malta)
 
             Next
 
             TipMaltaCB.SelectedItem = TipMaltaCB.Items.Item(0)
 
-            For Each valColA As Object In provinceColA
+            For Each esposizione As Object In esposizioni
 
-                EsposCB.Items.Add(valColA)
+                EsposCB.Items.Add(esposizione)
 
             Next
 
