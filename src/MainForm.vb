@@ -271,7 +271,7 @@ Partial Public Class MainForm
 
             'ROTTURA FRAGILE
             Dim Mrd0 As Double
-            Dim Mrd As Double
+            Dim rapportoDef As Double
             ' The denominator 2*etam-etak reaches zero at etak=0.007 and turns negative above it.
             yn0 = (2 * Ned) / (tw * fm) * (etam / (2 * etam - etak))
             ' Dividing by 10^6 turns N·mm into kN·m.
@@ -289,18 +289,17 @@ Partial Public Class MainForm
             ' epsf.
             epsf = etam / yn * (hinf - yn)
             If (epsf <= tau_dt) Then
-                ' Mrd holds the strain ratio etak over the reinforcement strain, here epsf itself.
-                Mrd = (etak / epsf)
-                Ngom = (tw * fm / 12) * ((2 * hinf * yn * Mrd * (2 * Mrd + 3)) + ((3 * Hw) * (yn * (2 + Mrd) - (Mrd * hinf))) - (2 * Math.Pow(yn, 2) * (Math.Pow(Mrd, 2) + 3 + (3 * Mrd))) - (2 * Math.Pow(Mrd, 2) * Math.Pow(hinf, 2)))
+                ' The strain ratio etak over the reinforcement strain, here epsf itself.
+                rapportoDef = (etak / epsf)
+                Ngom = (tw * fm / 12) * ((2 * hinf * yn * rapportoDef * (2 * rapportoDef + 3)) + ((3 * Hw) * (yn * (2 + rapportoDef) - (rapportoDef * hinf))) - (2 * Math.Pow(yn, 2) * (Math.Pow(rapportoDef, 2) + 3 + (3 * rapportoDef))) - (2 * Math.Pow(rapportoDef, 2) * Math.Pow(hinf, 2)))
                 Mrd_gom = (Ngom + tau_dt * EFt * n1 * tf * ((hinf - yn) / 12) * ((2 * yn) + (4 * hinf) - (3 * Hw))) / (Math.Pow(10, 6))
 
 
             Else
-                ' In this branch, Mrd holds a strain ratio, and yn is recomputed with the
-                ' reinforcement strain capped at tau_dt.
-                Mrd = (etak / tau_dt)
-                yn = ((2 * Ned) + (tw * Mrd * fm * hinf) + (EFt * n1 * tf * hinf * tau_dt)) / (tw * fm * (2 + Mrd) + (EFt * n1 * tf * tau_dt))
-                Ngom = (tw * fm / 12) * ((2 * hinf * yn * Mrd * (2 * Mrd + 3)) + ((3 * Hw) * (yn * (2 + Mrd) - (Mrd * hinf))) - (2 * Math.Pow(yn, 2) * (Math.Pow(Mrd, 2) + 3 + (3 * Mrd))) - (2 * Math.Pow(Mrd, 2) * Math.Pow(hinf, 2)))
+                ' In this branch, yn is recomputed with the reinforcement strain capped at tau_dt.
+                rapportoDef = (etak / tau_dt)
+                yn = ((2 * Ned) + (tw * rapportoDef * fm * hinf) + (EFt * n1 * tf * hinf * tau_dt)) / (tw * fm * (2 + rapportoDef) + (EFt * n1 * tf * tau_dt))
+                Ngom = (tw * fm / 12) * ((2 * hinf * yn * rapportoDef * (2 * rapportoDef + 3)) + ((3 * Hw) * (yn * (2 + rapportoDef) - (rapportoDef * hinf))) - (2 * Math.Pow(yn, 2) * (Math.Pow(rapportoDef, 2) + 3 + (3 * rapportoDef))) - (2 * Math.Pow(rapportoDef, 2) * Math.Pow(hinf, 2)))
                 Mrd_gom = (Ngom + tau_dt * EFt * n1 * tf * ((hinf - yn) / 12) * ((2 * yn) + (4 * hinf) - (3 * Hw))) / (Math.Pow(10, 6))
 
             End If
